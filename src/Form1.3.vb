@@ -113,6 +113,17 @@ Errore:
       
     End Sub
 
+    Private Sub MenuCopiaDa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCopiaDa.Click
+        On Error GoTo Errore
+        ' The reverse of MenuCopiaSu: the file comes back from the card into PathFileCn.
+        FileCopy(NomeDrivePCMCIA & NomeFileCn, PathFileCn & NomeFileCn)
+        MsgBox("Dati copiati da " & NomeDrivePCMCIA & NomeFileCn & " a " & PathFileCn & NomeFileCn & ".", 48)
+        Exit Sub
+Errore:
+        MsgBox("Impossibile copiare il file " & NomeDrivePCMCIA + NomeFileCn & ". Inserire la PCMCIA Card nello slot impostato dell'unita' " & NomeDrivePCMCIA & " e ritentare l'operazione.", 16)
+
+    End Sub
+
     Private Sub MenuVisualizzatore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuVisualizzatore.Click
         Dim Test As Boolean
         Test = True
@@ -191,6 +202,8 @@ Errore:
 
     Sub Genera()
 
+        ' The flags follow the types as they are now, also when no tab change has refreshed them.
+        DisplayVerifica()
         ' Generation needs every one of the six section flags to be non-False. A single False
         ' stops the whole file.
         If CodAnt <> False AndAlso ConImb <> False AndAlso GuiAnt <> False AndAlso Den <> False AndAlso GuiPos <> False AndAlso CodPos <> False Then
@@ -211,10 +224,10 @@ Errore:
         If OpenFileDialog1.FileName = "" Then
             NomeFileDati = NomeFileDati
         Else
-            ' Only the part after the last backslash is kept. For "C:\Dati\pezzo.bro" (length 17,
-            ' last "\" at 8), Right takes 9 chars and gives "pezzo.bro". With no backslash,
-            ' InStrRev gives 0 and the whole name is kept.
-            NomeFileDati = Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, Len(OpenFileDialog1.FileName) - InStrRev(OpenFileDialog1.FileName, "\"))
+            ' Only the part after the last directory separator ("\" on Windows) is kept. For
+            ' "C:\Dati\pezzo.bro" (length 17, last "\" at 8), Right takes 9 chars and gives
+            ' "pezzo.bro". With no separator, InStrRev gives 0 and the whole name is kept.
+            NomeFileDati = Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, Len(OpenFileDialog1.FileName) - InStrRev(OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar))
             Inizializzazione()
         End If
 

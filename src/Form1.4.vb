@@ -364,5 +364,54 @@ Partial Public Class Form1
         TextBox87.ReadOnly = True
         '----------------------------------
     End Sub
+    ''' <summary>
+    ''' The reverse of ProteggiTextBox: the same fields become editable and the same buttons are
+    ''' enabled again, until the next save locks them.
+    ''' </summary>
+    Sub SproteggiTextBox()
+        '----------------------------------
+        TextBox49.ReadOnly = False : TextBox48.ReadOnly = False : TextBox47.ReadOnly = False : TextBox39.ReadOnly = False
+        TextBox31.ReadOnly = False : TextBoxd.ReadOnly = False : TextBox1.ReadOnly = False : TextBox2.ReadOnly = False
+        TextBox3.ReadOnly = False : TextBox4.ReadOnly = False : TextBox5.ReadOnly = False : TextBox6.ReadOnly = False
+        Button1.Enabled = True : Button2.Enabled = True
+        '----------------------------------
+        TextBox14.ReadOnly = False : TextBox13.ReadOnly = False : TextBox12.ReadOnly = False : TextBox11.ReadOnly = False
+        TextBox10.ReadOnly = False : TextBox9.ReadOnly = False : TextBox8.ReadOnly = False
+        Button4.Enabled = True : Button5.Enabled = True
+        '----------------------------------
+        TextBox22.ReadOnly = False : TextBox21.ReadOnly = False : TextBox20.ReadOnly = False : TextBox19.ReadOnly = False
+        TextBox18.ReadOnly = False : TextBox17.ReadOnly = False : TextBox16.ReadOnly = False
+        Button7.Enabled = True : Button8.Enabled = True
+        '----------------------------------
+        TextBox30.ReadOnly = False : TextBox29.ReadOnly = False : TextBox28.ReadOnly = False : TextBox27.ReadOnly = False
+        TextBox26.ReadOnly = False : TextBox25.ReadOnly = False : TextBox24.ReadOnly = False
+        Button10.Enabled = True : Button11.Enabled = True
+        '----------------------------------
+        TextBox62.ReadOnly = False : TextBox61.ReadOnly = False : TextBox60.ReadOnly = False : TextBox59.ReadOnly = False
+        TextBox58.ReadOnly = False : TextBox57.ReadOnly = False : TextBox56.ReadOnly = False : TextBox15.ReadOnly = False
+        TextBox67.ReadOnly = False : TextBox66.ReadOnly = False : TextBox64.ReadOnly = False : TextBox63.ReadOnly = False
+        TextBox23.ReadOnly = False : TextBox65.ReadOnly = False : TextBox68.ReadOnly = False
+        '----------------------------------
+        TextBox38.ReadOnly = False : TextBox37.ReadOnly = False : TextBox36.ReadOnly = False : TextBox35.ReadOnly = False
+        TextBox34.ReadOnly = False : TextBox33.ReadOnly = False : TextBox32.ReadOnly = False
+        Button13.Enabled = True : Button14.Enabled = True
+        '----------------------------------
+        TextBox46.ReadOnly = False : TextBox45.ReadOnly = False : TextBox44.ReadOnly = False : TextBox43.ReadOnly = False
+        TextBox42.ReadOnly = False : TextBox41.ReadOnly = False : TextBox40.ReadOnly = False : TextBox7.ReadOnly = False
+        Button16.Enabled = True : Button17.Enabled = True
+        '----------------------------------
+        TextBox76.ReadOnly = False : TextBox74.ReadOnly = False : TextBox77.ReadOnly = False : TextBox75.ReadOnly = False
+        TextBox73.ReadOnly = False : TextBox72.ReadOnly = False : TextBox71.ReadOnly = False : TextBox70.ReadOnly = False
+        TextBox69.ReadOnly = False : TextBox85.ReadOnly = False : TextBox83.ReadOnly = False : TextBox86.ReadOnly = False
+        TextBox84.ReadOnly = False : TextBox82.ReadOnly = False : TextBox81.ReadOnly = False : TextBox80.ReadOnly = False
+        TextBox79.ReadOnly = False : TextBox78.ReadOnly = False
+        '----------------------------------
+        TextBox103.ReadOnly = False : TextBox101.ReadOnly = False : TextBox104.ReadOnly = False : TextBox102.ReadOnly = False
+        TextBox100.ReadOnly = False : TextBox99.ReadOnly = False : TextBox98.ReadOnly = False : TextBox97.ReadOnly = False
+        TextBox96.ReadOnly = False : TextBox94.ReadOnly = False : TextBox92.ReadOnly = False : TextBox95.ReadOnly = False
+        TextBox93.ReadOnly = False : TextBox91.ReadOnly = False : TextBox90.ReadOnly = False : TextBox89.ReadOnly = False
+        TextBox88.ReadOnly = False : TextBox87.ReadOnly = False
+        '----------------------------------
+    End Sub
 #End Region
 End Class

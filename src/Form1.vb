@@ -24,6 +24,13 @@ Partial Public Class Form1
     ''' the program.
     ''' </summary>
     <STAThread()> Public Shared Sub Main()
+        ' JALBEBEX, when set, names the program folder that holds Macro, Dati and Immagini.
+        If Environ("JALBEBEX") <> "" Then
+            PathMain = IO.Path.GetFullPath(Environ("JALBEBEX")).TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
+            PathFileCn = PathMain & "Macro" & IO.Path.DirectorySeparatorChar
+            PathFileDati = PathMain & "Dati" & IO.Path.DirectorySeparatorChar
+            PathImage = PathMain & "Immagini" & IO.Path.DirectorySeparatorChar
+        End If
         Application.Run(New Form1)
     End Sub
 
