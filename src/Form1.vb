@@ -25,8 +25,9 @@ Partial Public Class Form1
     ''' </summary>
     <STAThread()> Public Shared Sub Main()
         ' JALBEBEX, when set, names the program folder that holds Macro, Dati and Immagini.
-        If Environ("JALBEBEX") <> "" Then
-            PathMain = IO.Path.GetFullPath(Environ("JALBEBEX")).TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
+        Dim Cartella As String = Environ("JALBEBEX")
+        If Cartella <> "" Then
+            PathMain = IO.Path.GetFullPath(Cartella).TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
             PathFileCn = PathMain & "Macro" & IO.Path.DirectorySeparatorChar
             PathFileDati = PathMain & "Dati" & IO.Path.DirectorySeparatorChar
             PathImage = PathMain & "Immagini" & IO.Path.DirectorySeparatorChar

@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal windows that a job opens. Its Windows Forms timer ticks inside their message
 ''' loop: a message box is noted and closed, a file dialog gets NomeFile (Nothing cancels it), and
-''' any other form is handed to Rispondi.
+''' any other form is handed to Rispondi. The message box and file dialog are Mono's own forms.
 ''' </summary>
 Friend NotInheritable Class Risposte
     Implements IDisposable
