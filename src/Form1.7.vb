@@ -440,7 +440,7 @@ Partial Public Class Form1
         VarCN(625) = Val(TextBox71.Text)
         VarCN(626) = Val(TextBox70.Text)
         VarCN(627) = Val(TextBox86.Text)
-        VarCN(628) = Val(TextBox84.Text)
+        VarCN(628) = 0
         VarCN(629) = Val(TextBox84.Text)
         VarCN(681) = Val(TextBox77.Text)
         VarCN(682) = 120

@@ -29,23 +29,26 @@ Partial Public Class Form1
             MSG = "Misura richiesta del diam. massimo denti maggiore del diametro grezzo"
             Call VMsg()
         End If
-        If Val(TextBox24.Text) <> Val(TextBox26.Text) + Val(TextBox27.Text) Then
+        ' Sums and quotients of decimal lengths are inexact in binary, so these four checks allow
+        ' 0.000001: 3.1 + 2.2 is 5.300000000000001, and 22.2 / 7.4 is 2.9999999999999996.
+        ' The last two are written with Not so that NaN still fails them.
+        If System.Math.Abs(Val(TextBox24.Text) - (Val(TextBox26.Text) + Val(TextBox27.Text))) > 0.000001 Then
             MSG = "Misure introdotte lunghezza dentatura non corrette"
             Call VMsg()
         End If
-        If Val(TextBox56.Text) <> Val(TextBox15.Text) + Val(TextBox67.Text) Then
+        If System.Math.Abs(Val(TextBox56.Text) - (Val(TextBox15.Text) + Val(TextBox67.Text))) > 0.000001 Then
             MSG = "Misure introdotte lunghezza denti alternati non corrette"
             Call VMsg()
         End If
         ' The division is floating-point, so a blank or zero pitch gives infinity or NaN and this
         ' message shows instead of an exception. Example: 40 / 8 rounds to 5, so VarCN(740) must
         ' be 5.
-        If VarCN(740) - System.Math.Round(Val(TextBox26.Text) / Val(TextBox56.Text)) <> 0 Then
+        If Not System.Math.Abs(VarCN(740) - System.Math.Round(Val(TextBox26.Text) / Val(TextBox56.Text))) <= 0.000001 Then
             MSG = "Misure lunghezze dentatura alternata e/o passo alternato non corrette"
             Call VMsg()
         End If
         ' Here VarCN(760) must be one more than the rounded count: 30 / 6 = 5 requires 6.
-        If VarCN(760) - 1 - System.Math.Round(Val(TextBox27.Text) / Val(TextBox57.Text)) <> 0 Then
+        If Not System.Math.Abs(VarCN(760) - 1 - System.Math.Round(Val(TextBox27.Text) / Val(TextBox57.Text))) <= 0.000001 Then
             MSG = "Misure lunghezze dentatura costante e/o passo costante non corrette"
             Call VMsg()
         End If

@@ -9,9 +9,13 @@ Public Class GeneraTests
     <Fact>
     Public Sub GeneraScriveLeVariabiliDelCampione()
         Using F = FormConCampione(), R As New Risposte
+            F.TextBox84.Text = "4"
             F.ButtonGenera.PerformClick()
             Dim Righe = Macrovar()
             Assert.Equal(504, Righe.Length)
+            ' #628 mirrors #528, which is always 0; #629 mirrors #529.
+            Assert.Equal({"#528=0", "#529=4"}, {Righe(29), Righe(30)})
+            Assert.Equal({"#628=0", "#629=4"}, {Righe(129), Righe(130)})
             Assert.Equal({"%", "#500=210", "#501=0", "#502=392"}, Righe.Take(4))
             Assert.Contains("#567=#0", Righe)
             Assert.Contains("#740=5", Righe)
@@ -37,6 +41,14 @@ Public Class GeneraTests
             F.MenuItem7.PerformClick()
             Assert.Equal({"Misure introdotte lunghezza dentatura non corrette", "Dati generati in " & PathFileCn & "Macrovar.dat"}, R.Messaggi)
             Assert.True(File.Exists(PathFileCn & "Macrovar.dat"))
+
+            ' Decimal lengths that add up and pitches that divide them whole raise no message.
+            F.TextBox26.Text = "37.1" : F.TextBox27.Text = "49.2" : F.TextBox24.Text = "86.3"
+            F.TextBox56.Text = "5.3" : F.TextBox15.Text = "3.1" : F.TextBox67.Text = "2.2"
+            F.TextBox57.Text = "8.2"
+            R.Messaggi.Clear()
+            F.ButtonGenera.PerformClick()
+            Assert.Equal({"Dati generati in " & PathFileCn & "Macrovar.dat"}, R.Messaggi)
         End Using
     End Sub
 
