@@ -82,13 +82,9 @@ Partial Public Class Form1
 
     Private Sub MenuEditVarCN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuEditVarCN.Click
 
-        Dim Test As Boolean
-
-        Test = True
-
         ' ElaboraVarModule runs only while AbCalcVarCN is True. Otherwise Form3 shows the values
         ' as they already are.
-        If AbCalcVarCN = Test Then ElaboraVarModule()
+        If AbCalcVarCN = True Then ElaboraVarModule()
 
         Dim Form3 As New Form3
         Form3.ShowDialog()
@@ -106,10 +102,10 @@ Partial Public Class Form1
         ' below reports it. Both the source path and the target drive are joined by plain
         ' concatenation, so PathFileCn and NomeDrivePCMCIA must end with a separator.
         FileCopy(PathFileCn & NomeFileCn, NomeDrivePCMCIA & NomeFileCn)
-        MsgBox("Dati copiati da " & PathFileCn & NomeFileCn & " a " & NomeDrivePCMCIA & NomeFileCn & ".", 48)
+        MsgBox("Dati copiati da " & PathFileCn & NomeFileCn & " a " & NomeDrivePCMCIA & NomeFileCn & ".", MsgBoxStyle.Exclamation)
         Exit Sub
 Errore:
-        MsgBox("Impossibile copiare il file " & PathFileCn + NomeFileCn & ". Inserire la PCMCIA Card nello slot impostato dell'unita' " & NomeDrivePCMCIA & " e ritentare l'operazione.", 16)
+        MsgBox("Impossibile copiare il file " & PathFileCn + NomeFileCn & ". Inserire la PCMCIA Card nello slot impostato dell'unita' " & NomeDrivePCMCIA & " e ritentare l'operazione.", MsgBoxStyle.Critical)
       
     End Sub
 
@@ -117,19 +113,17 @@ Errore:
         On Error GoTo Errore
         ' The reverse of MenuCopiaSu: the file comes back from the card into PathFileCn.
         FileCopy(NomeDrivePCMCIA & NomeFileCn, PathFileCn & NomeFileCn)
-        MsgBox("Dati copiati da " & NomeDrivePCMCIA & NomeFileCn & " a " & PathFileCn & NomeFileCn & ".", 48)
+        MsgBox("Dati copiati da " & NomeDrivePCMCIA & NomeFileCn & " a " & PathFileCn & NomeFileCn & ".", MsgBoxStyle.Exclamation)
         Exit Sub
 Errore:
-        MsgBox("Impossibile copiare il file " & NomeDrivePCMCIA + NomeFileCn & ". Inserire la PCMCIA Card nello slot impostato dell'unita' " & NomeDrivePCMCIA & " e ritentare l'operazione.", 16)
+        MsgBox("Impossibile copiare il file " & NomeDrivePCMCIA + NomeFileCn & ". Inserire la PCMCIA Card nello slot impostato dell'unita' " & NomeDrivePCMCIA & " e ritentare l'operazione.", MsgBoxStyle.Critical)
 
     End Sub
 
     Private Sub MenuVisualizzatore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuVisualizzatore.Click
-        Dim Test As Boolean
-        Test = True
         ' This also catches Shell failing when NomeVisualEsterno cannot be started.
         On Error GoTo Errore
-        If AbVisualInterno = Test Then
+        If AbVisualInterno = True Then
             Dim Form5 As New Form5
             Form5.Show()
         Else
@@ -139,7 +133,7 @@ Errore:
         End If
         Exit Sub
 Errore:
-        MsgBox("Impossibile aprire il file " & PathFileCn + NomeFileCn & ". Verificare che l'impostazione del visualizzatore sia corretta. Provare a selezionare la casella [Utilizza visualizzatore interno] dalla scheda [Visualizzatore] del menu' [Opzioni]- [Impostazioni].", 16)
+        MsgBox("Impossibile aprire il file " & PathFileCn + NomeFileCn & ". Verificare che l'impostazione del visualizzatore sia corretta. Provare a selezionare la casella [Utilizza visualizzatore interno] dalla scheda [Visualizzatore] del menu' [Opzioni]- [Impostazioni].", MsgBoxStyle.Critical)
 
     End Sub
 
@@ -175,17 +169,13 @@ Errore:
 #Region "Dichiarazione di Funzioni e Sub interne"
 
     Sub Esci()
-        Dim Test As Boolean
-        Test = True
-
-
         ' Closing is allowed only when no file is shown (TabControl1 hidden) or TextBox1 is
         ' read-only. Editing fields otherwise blocks the exit until the data is saved.
-        If TabControl1.Visible = False OrElse (TextBox1.ReadOnly = Test) Then
+        If TabControl1.Visible = False OrElse (TextBox1.ReadOnly = True) Then
             ' ActiveForm is whichever form currently has focus, not necessarily this one.
             ActiveForm.Close()
         Else
-            MsgBox("Dati non salvati. Premere 'SALVA' e poi 'ESCI'.", 16)
+            MsgBox("Dati non salvati. Premere 'SALVA' e poi 'ESCI'.", MsgBoxStyle.Critical)
         End If
 
     End Sub
@@ -196,7 +186,7 @@ Errore:
     End Sub
 
     Sub Help()
-        MsgBox("Spiacente, funzione di help attualmente non supportata. Vedi 'Info'", 64)
+        MsgBox("Spiacente, funzione di help attualmente non supportata. Vedi 'Info'", MsgBoxStyle.Information)
 
     End Sub
 
@@ -209,7 +199,7 @@ Errore:
         If CodAnt <> False AndAlso ConImb <> False AndAlso GuiAnt <> False AndAlso Den <> False AndAlso GuiPos <> False AndAlso CodPos <> False Then
             WriteFileVariabiliCnc()
         Else
-            MsgBox("Dati introdotti non corretti. Creazione file " & NomeFileCn & " interrotta.", 16)
+            MsgBox("Dati introdotti non corretti. Creazione file " & NomeFileCn & " interrotta.", MsgBoxStyle.Critical)
         End If
 
     End Sub
